@@ -1015,4 +1015,62 @@ Public Class Hospitalizacie3Validation
     End Function
 #End Region
 
+#Region " ValidRow "
+    ''' <summary>
+    ''' All row checks on one row given as its batch file fields, in the order that the batch file
+    ''' writes them (see Docs\Rozhranie.txt). The result holds a message per field, "" where the
+    ''' field passes; the time in field 8 has its own entry at index 22, the reason in field 12 at
+    ''' index 23. The checks that correct a value (the padded time, the sender) write it back into f.
+    ''' </summary>
+    Public Function ValidRow(ByVal f() As String, ByVal isEU As Boolean, ByVal datumDavky As Date) As String()
+        Dim m(23) As String
+        Dim msg As String = ""
+        Dim typRiadku As String = f(0)
+        Dim typ As String = f(7)
+        Dim cas As String = Mid(f(8), 10)
+
+        m(0) = ValidTypRiadku(typRiadku)
+        If Not ValidOddelenie(f(1), msg) Then m(1) = msg
+        If Not ValidCisloPoistenca(f(2), isEU, msg) Then m(2) = msg
+        If Not ValidMenoPoistenca(f(3), msg) Then m(3) = msg
+        If Not ValidEUstat(f(4), isEU, msg) Then m(4) = msg
+        If Not ValidEUID(f(5), isEU, msg) Then m(5) = msg
+        If Not ValidEUsex(f(6), isEU, msg) Then m(6) = msg
+        m(7) = ValidTypHospitalizacie(typ, typRiadku)
+        m(8) = ValidDatumHospi(f(8), typ, datumDavky, typRiadku)
+        If Not ValidCasNastupu(cas, typRiadku, typ, msg) Then
+            m(22) = msg
+        ElseIf cas <> "" Then
+            f(8) = Left(f(8), 8) & " " & cas
+        End If
+        If Not ValidDiagnoza(f(9), msg) Then m(9) = msg
+        ' The sender is required for type A; for P it is optional, but its form is checked.
+        If typ = "P" Then
+            If Not ValidKodOdporucajuceho(f(11), f(10), msg) Then m(11) = msg
+        Else
+            m(11) = ValidOdosielatel(f(11), f(10), typ)
+        End If
+        m(12) = ValidUkoncenie(f(12), typ)
+        If Not ValidOdbornostUkoncenia(Mid(f(12), 2), typ, msg) Then m(12) &= msg
+        If Not ValidTypUkoncenia(Left(f(12), 1), typ, msg) Then m(23) = msg
+        If typRiadku = "H" Then
+            m(13) = ValidHospiCena(f(13), typRiadku, typ)
+        Else
+            m(13) = ValidSZMCena(f(13), typRiadku)
+        End If
+        m(14) = ValidKodCL(f(14), typRiadku, typ)
+        m(15) = ValidDatumCL(f(15), typ, typRiadku)
+        m(16) = ValidHospiPoznamka(f(16), typRiadku, typ)
+        m(17) = ValidSzmKatCislo(f(17), typRiadku)
+        m(18) = ValidSZMMnozstvo(f(18), typRiadku)
+        m(19) = ValidSzmDatumPouzitia(f(19), typRiadku)
+        m(20) = ValidPoznamka(f(20), typRiadku)
+        m(21) = ValidDarcaKrvi(f(21))
+        For i As Integer = 0 To m.Length - 1
+            m(i) = "" & m(i)
+        Next
+        Return m
+    End Function
+#End Region
+
 End Class

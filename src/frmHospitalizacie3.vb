@@ -61,7 +61,7 @@ Partial Public Class frmHospitalizacie3
     ''' folder. The Jet 4.0 OLE DB provider exists only for 32-bit processes, so the connection
     ''' cannot open if the program runs as 64-bit.
     ''' </summary>
-    Private cnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
+    Friend Shared cnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;" & _
         "Data Source=" & Application.StartupPath & "\calranor3.mdb;" & _
         "Password=;" & _
         "User ID=Admin;"
