@@ -112,7 +112,7 @@ Partial Public Class frmHospitalizacie3
                 "" & row("cislo_poistenca"), "" & row("eu_id") <> "", "" & row("eu_id"), "" & row("eu_stat"), "" & row("eu_sex"), _
                 "" & row("typ_hospitalizacie"), DateFromDb(row("datum_nastupu")), "" & row("cas_nastupu"), "" & row("diagnoza"), _
                 "" & row("typ_odosielatela"), "" & row("kod_odosielatela"), "" & row("ukoncenie"), "" & row("ukoncenie_odbornost"), _
-                "" & row("poznamka"), Math.Round(Val("" & row("cena_hospitalizacie")), 2), kod, "" & row("szm_dovod"), _
+                "" & row("poznamka"), Math.Round(CDbl(If(IsDBNull(row("cena_hospitalizacie")), 0, row("cena_hospitalizacie"))), 2), kod, "" & row("szm_dovod"), _
                 DateFromDb(row("szm_datum_pouzitia")), Val("" & row("szm_mnozstvo")).ToString, "" & row("darca_krvi"), typRiadku, _
                 DateFromDb(row("datum_cl")))
             rows.Add(r)
