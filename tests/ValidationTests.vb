@@ -225,6 +225,38 @@ Public Class ValidationTests
         Assert.Equal("", v.ValidSzmDatumPouzitia("", "H"))
     End Sub
 
+    Private Shared Function Row(ByVal typRiadku As String, ByVal typ As String, ByVal kod As String) As String()
+        Return {typRiadku, "001101", "8001011234", "NOVAK", "", "", "", typ, "20130901 930", "J04", "X", kod, "", "", "", "", "", "", "0", "", "", ""}
+    End Function
+
+    <Fact>
+    Public Sub ValidRow_ChoosesTheChecksByTypeAndWritesCorrectionsBack()
+        Dim batch As New Date(2013, 9, 1)
+        Dim f() As String = Row("H", "P", "P12345001101")
+        Assert.All(v.ValidRow(f, False, batch), Sub(m) Assert.Equal("", m))
+        Assert.Equal("O", f(10))
+        Assert.Equal("20130901 0930", f(8))
+
+        f = Row("H", "K", "A12345107")
+        Dim messages() As String = v.ValidRow(f, False, batch)
+        Assert.Equal("", f(11))
+        Assert.Equal("", messages(11))
+        Assert.StartsWith("Kód ukončenia hospitalizácie musí byť v tvare XYYY", messages(12))
+        Assert.Equal("Typ ukončenia musí byť nastavený.", messages(23))
+
+        f = Row("H", "A", "A1234")
+        f(8) = "20130901 9"
+        messages = v.ValidRow(f, False, batch)
+        Assert.StartsWith("Nesprávne vyplnený kód odosielateľa", messages(11))
+        Assert.StartsWith("Čas sa zadáva v tvare HHMM", messages(22))
+
+        f = Row("S", "N", "")
+        messages = v.ValidRow(f, False, batch)
+        Assert.StartsWith("Cena musí byť v riadku typu S, O, J vyplnená.", messages(13))
+        Assert.NotEqual("", messages(17))
+        Assert.NotEqual("", messages(20))
+    End Sub
+
     <Fact>
     Public Sub ValidDarcaKrvi_ListedCodesOnly()
         Assert.Equal("", v.ValidDarcaKrvi(""))
