@@ -434,8 +434,8 @@ Partial Public Class frmHospitalizacie3
         txtEUstat.Text = f(4)
         txtEUID.Text = f(5)
         txtEUsex.Text = f(6)
-        dtpDatumNastupu.Value = If(FieldDate(f(8)), Date.MinValue)
-        txtCasNastupu.Text = Mid(f(8), 10)
+        ShowDate(dtpDatumNastupu, f(8))
+        If f(8) <> "" Then txtCasNastupu.Text = Mid(f(8), 10)
         txtDiagnoza.Text = f(9)
         cmbOdosielatelTyp.SelectedValue = f(10)
         txtOdosielatelKod.Text = f(11)
@@ -444,13 +444,24 @@ Partial Public Class frmHospitalizacie3
         txtCenaHospi.Text = f(13)
         txtCena.Text = f(13)
         txKodCL.Text = f(14)
-        dtpDatumCL.Value = If(FieldDate(f(15)), Date.MinValue)
+        ShowDate(dtpDatumCL, f(15))
         txtPoznamka.Text = f(16)
         txtSzmKatCislo.Text = f(17)
         txtSZMMnozstvo.Text = f(18)
-        szmDatumPouzitia.Value = If(FieldDate(f(19)), Date.MinValue)
+        ShowDate(szmDatumPouzitia, f(19))
         txtSZMDovod.Text = f(20)
         cmbDK.SelectedValue = f(21)
+    End Sub
+
+    ''' <summary>
+    ''' An empty field blanks the picker; a date is shown in the form dd.MM.yyyy (the designer
+    ''' starts the pickers blank).
+    ''' </summary>
+    Private Sub ShowDate(ByVal picker As UIComponent.DateTimePicker, ByVal field As String)
+        Dim d As Date? = FieldDate(field)
+        picker.Value = If(d, Date.MinValue)
+        If d.HasValue Then picker.CustomFormat = "dd.MM.yyyy"
+        picker.Invalidate()
     End Sub
 
     Private Sub ShowBodyRow()

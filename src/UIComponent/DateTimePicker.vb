@@ -38,6 +38,8 @@ Public Class DateTimePicker
                 ' A single space makes the field look empty. MinValue never reaches the base
                 ' value, since the base picker rejects dates before its MinDate.
                 CustomFormat = " "
+                ' Mono's picker does not repaint when only CustomFormat changes.
+                Invalidate()
             Else
                 If bIsNull = True Then
                     Format = oldFormat
@@ -73,6 +75,16 @@ Public Class DateTimePicker
         End If
 
         MyBase.OnCloseUp(eventargs)
+    End Sub
+
+    ' Mono's picker raises no CloseUp: there a date picked in the calendar ends the empty state.
+    Protected Overrides Sub OnValueChanged(ByVal eventargs As EventArgs)
+        If bIsNull = True Then
+            Format = DateTimePickerFormat.Custom
+            CustomFormat = "dd.MM.yyyy"
+            bIsNull = False
+        End If
+        MyBase.OnValueChanged(eventargs)
     End Sub
 
     Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
