@@ -55,7 +55,7 @@ Public Class frmHospitalizacie3LoadBatch
     Private Sub WriteLog(ByVal title As String, ByVal findings As List(Of String))
         If findings.Count = 0 Then findings.Add("Bez chýb.")
         findings.Insert(0, title & " (" & Now.ToString & ")")
-        System.IO.File.WriteAllLines(frmShowLog.LogFile("I"), findings.ToArray, System.Text.Encoding.UTF8)
+        System.IO.File.WriteAllLines(frmShowLog.LogFile("I"), findings.ToArray, System.Text.Encoding.Default)
     End Sub
 
     ''' <summary>

@@ -47,8 +47,8 @@ Public Class LoadBatchTests
         Using log As New frmShowLog
             log.sLogType = "I"
             log.Show()
-            Assert.Equal(2, log.txtLog.Lines.Length)
-            Assert.StartsWith("Dávka 1, riadok 2, Diagnóza: Diagnóza musí mať tvar", log.txtLog.Lines(1))
+            Assert.Equal(2, log.txtDocument.Lines.Length)
+            Assert.StartsWith("Dávka 1, riadok 2, Diagnóza: Diagnóza musí mať tvar", log.txtDocument.Lines(1))
         End Using
     End Sub
 
