@@ -4,11 +4,6 @@ Partial Public Class frmHospitalizacie3
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Ids of the stored rows removed since the last save; BodySave deletes them.
-    ''' </summary>
-    Private DeletedRowIds As New List(Of Long)
-
-    ''' <summary>
     ''' The names of a row's batch file fields (RowFields), the columns of the Zoznam tab.
     ''' </summary>
     Friend Shared ReadOnly RowFieldNames() As String = {"Typ riadku", "Oddelenie", "Číslo poistenca", "Meno poistenca", _
@@ -312,7 +307,6 @@ Partial Public Class frmHospitalizacie3
     Private Sub BodyInitialize()
         BodyRows = New Hospitalizacie3BodyRows
         BodyRow = New Hospitalizacie3BodyRow
-        DeletedRowIds.Clear()
         ShowBodyRow()
     End Sub
 
@@ -359,7 +353,6 @@ Partial Public Class frmHospitalizacie3
     Private Sub BodyOpen()
         BodyRows = ReadBodyRows(cn, Header.Id)
         BodyRow = If(BodyRows.Count > 0, BodyRows(0), New Hospitalizacie3BodyRow)
-        DeletedRowIds.Clear()
         ShowBodyRow()
         BodyEnable(True)
         BodyButtonsEnable(True)
@@ -368,10 +361,6 @@ Partial Public Class frmHospitalizacie3
 
     Private Function BodySave() As Boolean
         Try
-            For Each id As Long In DeletedRowIds
-                DbCommand(cn, "DELETE FROM HospitalizacieBody WHERE id_riadku = ?", id).ExecuteNonQuery()
-            Next
-            DeletedRowIds.Clear()
             For Each row As Hospitalizacie3BodyRow In BodyRows
                 SaveBodyRecord(cn, Header.Id, row)
             Next
@@ -563,12 +552,12 @@ Partial Public Class frmHospitalizacie3
     End Sub
 
     ''' <summary>
-    ''' Removes the current row; a stored row is deleted from the database at the next save.
+    ''' Removes the current row; a stored row is deleted from the database at once.
     ''' </summary>
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim index As Integer = CurrentRowIndex()
         If BodyRows.Contains(BodyRow) Then
-            If BodyRow.Id <> 0 Then DeletedRowIds.Add(BodyRow.Id)
+            If BodyRow.Id <> 0 Then DbCommand(cn, "DELETE FROM HospitalizacieBody WHERE id_riadku = ?", BodyRow.Id).ExecuteNonQuery()
             BodyRows.Remove(BodyRow)
         End If
         BodyRow = New Hospitalizacie3BodyRow

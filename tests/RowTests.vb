@@ -89,6 +89,7 @@ Public Class RowTests
             editor.btnPrevious.PerformClick()
             Assert.Equal("2", editor.txtCurrentRow.Text)
             editor.btnDelete.PerformClick()
+            Assert.Equal(2, Query("SELECT id_riadku FROM HospitalizacieBody").Rows.Count)
             Assert.Equal("2", editor.lblRowsCount.Text)
             Assert.Equal("TRETI", editor.txtMenoPoistenca.Text)
             editor.btnClearRow.PerformClick()
