@@ -39,8 +39,8 @@ Partial Public Class frmHospitalizacie3
     ''' Dates are stored as numbers RRRRMMDD; an empty date as NULL.
     ''' </summary>
     Private Shared Function DbDate(ByVal d As Date?) As Object
-        If d.HasValue AndAlso d.Value <> Date.MinValue Then Return CInt(Format(d.Value, "yyyyMMdd"))
-        Return DBNull.Value
+        If DateField(d) = "" Then Return DBNull.Value
+        Return CInt(DateField(d))
     End Function
 
     Private Shared Function DateFromDb(ByVal value As Object) As Date
@@ -156,6 +156,14 @@ Partial Public Class frmHospitalizacie3
         Return ""
     End Function
 
+    ''' <summary>
+    ''' Field 8: the date and the time (HHMM) separated by a space; empty when there is no date.
+    ''' </summary>
+    Private Shared Function DateTimeField(ByVal d As Date?, ByVal cas As String) As String
+        If DateField(d) = "" Then Return ""
+        Return DateField(d) & " " & cas
+    End Function
+
     Private Shared Function FieldDate(ByVal s As String) As Date?
         Dim d As Date
         If Date.TryParseExact(Strings.Left(s, 8), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then Return d
@@ -168,7 +176,7 @@ Partial Public Class frmHospitalizacie3
     ''' </summary>
     Friend Shared Function RowFields(ByVal r As Hospitalizacie3BodyRow) As String()
         Dim f() As String = {r.TypRiadku, r.Oddelenie, r.CisloPoistenca, r.Meno, r.StatEU, r.idEU, r.SexEU, r.TypHospitalizacie, _
-            If(DateField(r.Datum) = "", "", DateField(r.Datum) & " " & r.Cas), r.Dgn, r.TypOdosielatela, r.KodOdosielatela, _
+            DateTimeField(r.Datum, r.Cas), r.Dgn, r.TypOdosielatela, r.KodOdosielatela, _
             r.DovodUkonceniaKod & r.DovodUkonceniaOdbornost, If(r.Cena = 0, "", r.Cena.ToString(Globalization.CultureInfo.InvariantCulture)), _
             If(r.IsHospi, r.SzmKatalogoveCislo, ""), DateField(r.DatumCL), r.Poznamka, If(r.IsHospi, "", r.SzmKatalogoveCislo), _
             r.SzmMnozstvo.ToString, DateField(r.SzmDatumPouzitia), r.SzmDovod, r.DarcaKrvi}
@@ -379,7 +387,7 @@ Partial Public Class frmHospitalizacie3
         Dim f() As String = {cmbTypRiadku.SelectedValue, cmbOddelenia.Text, If(chkSR.Checked, txtCisloPoistenca.Text, ""), _
             txtMenoPoistenca.Text, If(chkEU.Checked, txtEUstat.Text, ""), If(chkEU.Checked, txtEUID.Text, ""), _
             If(chkEU.Checked, txtEUsex.Text, ""), cmbHospitalizaciaTyp.SelectedValue, _
-            If(dtpDatumNastupu.Value = Date.MinValue, "", Format(dtpDatumNastupu.Value, "yyyyMMdd") & " " & txtCasNastupu.Text), _
+            DateTimeField(dtpDatumNastupu.Value, txtCasNastupu.Text), _
             txtDiagnoza.Text, cmbOdosielatelTyp.SelectedValue, txtOdosielatelKod.Text, cmbUkoncenieTyp.SelectedValue & txtUkoncenieOdbornost.Text, _
             If(cmbTypRiadku.SelectedValue = "H", txtCenaHospi.Text, txtCena.Text), txKodCL.Text, DateField(dtpDatumCL.Value), _
             txtPoznamka.Text, txtSzmKatCislo.Text, txtSZMMnozstvo.Text, DateField(szmDatumPouzitia.Value), txtSZMDovod.Text, cmbDK.SelectedValue}
