@@ -158,11 +158,9 @@ Public Class Hospitalizacie3BodyRow
             Return _datum
         End Get
         Set(value As Date?)
-            ' When either side is Nothing, the lifted <> gives Nothing, which If treats as
-            ' False. So setting a date on a row that had none, or clearing it, leaves Changed
-            ' as it was. Only a change from one date to another sets it. The other Date?
-            ' setters behave the same way.
-            If value <> _datum Then _changed = True
+            ' Nullable.Equals also compares with Nothing, where the lifted <> gives Nothing: setting a
+            ' date on a row that had none, or clearing it, is a change too.
+            If Not Nullable.Equals(value, _datum) Then _changed = True
             _datum = value
         End Set
     End Property
@@ -308,7 +306,7 @@ Public Class Hospitalizacie3BodyRow
             Return _szmDatumPouzitia
         End Get
         Set(value As Date?)
-            If value <> _szmDatumPouzitia Then _changed = True
+            If Not Nullable.Equals(value, _szmDatumPouzitia) Then _changed = True
             _szmDatumPouzitia = value
         End Set
     End Property
@@ -347,7 +345,7 @@ Public Class Hospitalizacie3BodyRow
             Return _DatumCL
         End Get
         Set(value As Date?)
-            If value <> _DatumCL Then _changed = True
+            If Not Nullable.Equals(value, _DatumCL) Then _changed = True
             _DatumCL = value
         End Set
     End Property

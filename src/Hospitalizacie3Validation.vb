@@ -221,9 +221,8 @@ Public Class Hospitalizacie3Validation
         ' EU insured persons are not checked here. Their identity is covered by ValidEUstat,
         ' ValidEUID and ValidEUsex.
         If Not isEU Then
-            ' The pattern is not anchored. Match therefore succeeds when a run of nine or ten
-            ' digits occurs anywhere in the trimmed value.
-            Expression = New System.Text.RegularExpressions.Regex("[0-9]{9,10}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            ' The whole trimmed value must be nine or ten digits.
+            Expression = New System.Text.RegularExpressions.Regex("^[0-9]{9,10}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             msg = "Číslo poistenca musí byť rodné číslo bez znaku '/'!" & vbNewLine
             If Not Expression.Match(Trim(sCisloPoistenca).ToUpper).Success Then
                 msgError = msg
@@ -403,11 +402,11 @@ Public Class Hospitalizacie3Validation
         ' The length chooses the pattern: one letter followed by 2, 3 or 4 digits. Because each
         ' pattern is as wide as the code, a match covers the whole code, for example "Z761" or
         ' "F1013". Any other length, including Nothing, is rejected.
-        If Len(sDiagnoza) = 3 Then
+        If Len(Trim(sDiagnoza)) = 3 Then
             Expression = New System.Text.RegularExpressions.Regex("[A-Z][0-9]{2}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-        ElseIf Len(sDiagnoza) = 4 Then
+        ElseIf Len(Trim(sDiagnoza)) = 4 Then
             Expression = New System.Text.RegularExpressions.Regex("[A-Z][0-9]{3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-        ElseIf Len(sDiagnoza) = 5 Then
+        ElseIf Len(Trim(sDiagnoza)) = 5 Then
             Expression = New System.Text.RegularExpressions.Regex("[A-Z][0-9]{4}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
         Else
             msgError = "Diagnóza musí mať tvar podľa MKCH-10, bez interpunkčného znamienka, resp. podľa novej kategorizácie diagnóz platnej od 01.09.2013! Pr.: J04 (pre J04), Z761 (pre Z76.1), resp. F1013 (pre Z10.13)." & vbNewLine
@@ -427,9 +426,8 @@ Public Class Hospitalizacie3Validation
 
 #Region " ValidDatumHospi "
     ''' <summary>
-    ''' The input is "RRRRMMDD hhmm" with the time at position 9, for example "20130901 0930". Any
-    ''' non-blank input must have at least eight characters, otherwise Substring throws. Only the
-    ''' date part takes part in the checks below.
+    ''' The input is "RRRRMMDD hhmm" with the time at position 9, for example "20130901 0930". Only
+    ''' the date part, its first eight characters, takes part in the checks below.
     ''' </summary>
     Public Function ValidDatumHospi(ByVal inputDatum As String, ByVal sTyp As String, _
                                     ByVal sDatumDavky As Date, ByVal sTypRiadku As String) As String
@@ -438,7 +436,6 @@ Public Class Hospitalizacie3Validation
         Dim sCas As String = ""
         Dim msg As String = ""
         Dim sTempCas As Date
-        Dim sTempDatum As Date
         Dim sTypRiadku_U As String
         Dim sTyp_JA As String
         Dim bReturn As Boolean
@@ -449,7 +446,7 @@ Public Class Hospitalizacie3Validation
             sDatum = inputDatum.Substring(0, 8)
             sCas = inputDatum.Substring(9, 4)
         ElseIf inputDatum.Trim.Length > 0 And Len(inputDatum) < 13 Then
-            sDatum = inputDatum.Substring(0, 8)
+            sDatum = Left(inputDatum, 8)
             sCas = ""
         End If
 
@@ -457,7 +454,7 @@ Public Class Hospitalizacie3Validation
         Select Case sTypRiadku_U
             Case "H"
                 msg = ""
-                If IsNumeric(sDatum) Then
+                If Len(sDatum) = 8 AndAlso IsNumeric(sDatum) AndAlso IsDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4)) Then
                     ' The date is rebuilt as day.month.year before parsing, so "20130901" becomes
                     ' "01.09.2013". CDate reads it with the current culture, which must therefore
                     ' accept that order.
@@ -481,7 +478,7 @@ Public Class Hospitalizacie3Validation
                     End If
                 Else
                     ' For types N, B, C and D the date may be left empty. Something present but
-                    ' non-numeric still gives the format message.
+                    ' not a date still gives the format message.
                     bReturn = sTyp = "N" Or sTyp = "B" Or sTyp = "C" Or sTyp = "D"
                     If bReturn Then
                         If Len(sDatum) > 0 Then
@@ -496,8 +493,7 @@ Public Class Hospitalizacie3Validation
                 msg = ""
                 If Len(sDatum) > 0 Then
                     If IsNumeric(sDatum) Then
-                        sTempDatum = CDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
-                        bReturn = Not IsDate(sTempDatum)
+                        bReturn = Len(sDatum) < 8 OrElse Not IsDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
                         If bReturn Then
                             msg = "Dátum a čas musí byť v tvare RRRRMMDD hhmm, kde RRRR je rok, MM je mesiac a DD je deň, hh je hodina, mm su minuty." & vbNewLine
                         End If
@@ -563,7 +559,7 @@ Public Class Hospitalizacie3Validation
         ' The country is checked only for EU insured persons. For all others msgError is cleared
         ' and True is returned.
         If isEU Then
-            Expression = New System.Text.RegularExpressions.Regex("[A-Z]{1,3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            Expression = New System.Text.RegularExpressions.Regex("^[A-Z]{1,3}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             If Not Expression.Match(Trim(sEUStat).ToUpper).Success Then
                 msgError = "Štát u EÚ poistenca musí mať 1 až 3 znaky." & vbNewLine
                 Expression = Nothing
@@ -581,8 +577,8 @@ Public Class Hospitalizacie3Validation
         Dim Expression As System.Text.RegularExpressions.Regex
 
         If isEU Then
-            ' The ID needs a run of 9 to 20 letters or digits.
-            Expression = New System.Text.RegularExpressions.Regex("([A-Z]|[0-9]){9,20}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+            ' The ID is 9 to 20 letters or digits.
+            Expression = New System.Text.RegularExpressions.Regex("^([A-Z]|[0-9]){9,20}$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
             If Not Expression.Match(Trim(sEUID).ToUpper).Success Then
                 msgError = "ID u EÚ poistenca musí mať 9 až 20 znakov."
                 Expression = Nothing
@@ -641,7 +637,7 @@ Public Class Hospitalizacie3Validation
         End Select
         ' Hours must be 00–23 and minutes 00–59, so "2400" and "0960" are rejected. Characters
         ' after the fourth are not examined.
-        If sCas.Length > 0 AndAlso CDbl(sCas.Substring(0, 2)) < 24 AndAlso CDbl(sCas.Substring(2, 2)) < 60 Then
+        If sCas.Length > 0 AndAlso IsNumeric(sCas) AndAlso CDbl(sCas.Substring(0, 2)) < 24 AndAlso CDbl(sCas.Substring(2, 2)) < 60 Then
             msgError = ""
         Else
             msgError = "Čas nie je v správnom formáte. Čas sa zadáva v tvare HHMM bez dvojbodky, kde HH su hodiny na dve číslice napr. (9 ako 09) a MM sú minúty na dve číslice."
@@ -913,7 +909,6 @@ Public Class Hospitalizacie3Validation
     Public Function ValidSzmDatumPouzitia(ByVal inputDatum As String, ByVal TypRiadku As String) As String
         Dim strError As String = "Dátum použitia / vykonania musí byť v riadku typu S, O, J, V vyplnený a musí byť v tvare RRRRMMDD, kde RRRR je rok, MM je mesiac a DD je deň, hh je hodina, mm su minúty." & vbNewLine
         Dim sDatum As String = ""
-        Dim sTempDatum As Date
         Dim bReturn As Boolean
 
         ' For S, O, J and V rows the trimmed date must be exactly eight characters. For other rows
@@ -926,12 +921,11 @@ Public Class Hospitalizacie3Validation
         End If
 
         If inputDatum.Trim.Length = 8 Then
-            sDatum = inputDatum
+            sDatum = inputDatum.Trim
             bReturn = IsNumeric(sDatum)
             If bReturn Then
-                ' The date is parsed as day.month.year, the same way as in ValidDatum.
-                sTempDatum = CDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
-                bReturn = IsDate(sTempDatum)
+                ' The date is read as day.month.year, the same way as in ValidDatum.
+                bReturn = IsDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
                 If bReturn Then
                     strError = ""
                 End If
@@ -987,13 +981,12 @@ Public Class Hospitalizacie3Validation
         Dim sDatum As String = ""
         Dim sCas As String = ""
         Dim msg As String = ""
-        Dim sTempCas As Date
 
         If Len(inputDatum) = 13 Then
             sDatum = inputDatum.Substring(0, 8)
             sCas = inputDatum.Substring(9, 4)
         ElseIf inputDatum.Trim.Length > 0 And Len(inputDatum) < 13 Then
-            sDatum = inputDatum.Substring(0, 8)
+            sDatum = Left(inputDatum, 8)
             sCas = ""
         End If
 
@@ -1003,9 +996,8 @@ Public Class Hospitalizacie3Validation
             If Len(sDatum) = 0 Then
                 msg = ""
             ElseIf IsNumeric(sDatum) Then
-                ' The date is parsed as day.month.year, the same way as in ValidDatumHospi.
-                sTempCas = CDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
-                If Not IsDate(sTempCas) Then
+                ' The date is read as day.month.year, the same way as in ValidDatumHospi.
+                If Len(sDatum) < 8 OrElse Not IsDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4)) Then
                     msg = "Dátum zaradenia poistenca na CL v predchádzajúcej ZP musí byť v tvare RRRRMMDD hhmm, kde RRRR je rok, MM je mesiac a DD je deň, hh je hodina, mm su minuty." & vbNewLine
                 End If
             End If

@@ -167,12 +167,14 @@ Partial Public Class frmHospitalizacie3
     Private Sub frmHospitalizacie3_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Me.SaveHeaderToClass()
         If (Me.Header.Changed Or Me.BodyRows.AnyRowChanged) Then
-            ' Only Yes acts. e.Cancel is always set to False below, so No and Cancel both close
-            ' without saving, and the form also closes if the save fails.
+            ' No closes without saving; Cancel, or a save that fails, keeps the form open.
             Dim result As Integer = MsgBox("Aktuálna dávka bola zmenená. Chcete uložiť zmeny?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Hospitalizácie - ukončenie")
             Select Case result
                 Case MsgBoxResult.Yes
-                    DavkaSave()
+                    If Not DavkaSave() Then e.Cancel = True : Exit Sub
+                Case MsgBoxResult.Cancel
+                    e.Cancel = True
+                    Exit Sub
             End Select
         End If
 
@@ -370,7 +372,6 @@ Partial Public Class frmHospitalizacie3
             Dim actualTypHospi As String = cmbHospitalizaciaTyp.SelectedValue
             Dim allowTypHospi As Boolean = False
 
-            ' In this branch the flag is not set back to True afterwards.
             HospiTypeChangeReset = False
 
             Dim newDataViewHospiTyp As DataView = LoadTypyHospitalizacii().DefaultView
@@ -391,6 +392,7 @@ Partial Public Class frmHospitalizacie3
             If allowTypHospi Then
                 cmbHospitalizaciaTyp.SelectedValue = actualTypHospi
             End If
+            HospiTypeChangeReset = True
 
             txtCasNastupu.Text = "0000"
             txtCasNastupu.Enabled = False
@@ -489,9 +491,8 @@ Partial Public Class frmHospitalizacie3
             Dim result As Integer = MsgBox("Aktuálna dávka bola zmenená. Chcete uložiť zmeny?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Ukončenie")
             Select Case result
                 Case MsgBoxResult.Yes
-                    ' Unlike the open button, the result of DavkaSave is not checked here, so a
-                    ' failed save still goes on to a new batch.
-                    DavkaSave()
+                    ' A failed save keeps the current batch.
+                    If Not DavkaSave() Then Exit Sub
                 Case MsgBoxResult.Cancel
                     Exit Sub
             End Select
@@ -559,7 +560,8 @@ Partial Public Class frmHospitalizacie3
             Dim newMainLog As New frmShowLog()
             newMainLog.sLogType = "I"
             newMainLog.Show()
-
+        Else
+            newLoadBatch.Dispose()
         End If
 
         If Me.cn.State = ConnectionState.Closed Then

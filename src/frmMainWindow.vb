@@ -77,9 +77,6 @@ Public Class frmMainWindow
         Dim tempCookies As New System.Net.CookieContainer()
         Dim IPServer As String
         Dim PortServer As String
-        Dim UserProxy As String
-        Dim PasswordProxy As String
-        Dim DomaProxy As String
         Dim LatestVersion As String
         Dim Result As System.Windows.Forms.DialogResult = Windows.Forms.DialogResult.OK
 
@@ -89,16 +86,12 @@ Public Class frmMainWindow
         IPServer = mySettings.txtIP.Text
         PortServer = mySettings.txtPort.Text
 
-        UserProxy = mySettings.txtIP.Text
-        PasswordProxy = mySettings.txtPort.Text
-
-        DomaProxy = mySettings.txtIP.Text
-
         If IPServer <> "" And PortServer <> "" Then
             Dim ProxyURL As String = "http://" + IPServer + ":" + PortServer + "/"
             Dim ProxyObject As New System.Net.WebProxy(ProxyURL)
 
-            ProxyObject.Credentials = New System.Net.NetworkCredential(UserProxy, PasswordProxy, DomaProxy)
+            ' The settings hold no proxy account: the proxy gets the signed-in user's credentials.
+            ProxyObject.Credentials = System.Net.CredentialCache.DefaultCredentials
             temp.Proxy = ProxyObject
         End If
 
@@ -135,7 +128,7 @@ Public Class frmMainWindow
                                 My.Application.Info.Version.Minor.ToString + "." + _
                                 My.Application.Info.Version.Build.ToString
 
-                If output.AktualnaVerzia > LatestVersion Then
+                If New Version(output.AktualnaVerzia) > New Version(LatestVersion) Then
 
                     Select Case output.TypAktualizacie
                         Case "R"

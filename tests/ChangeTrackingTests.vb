@@ -25,15 +25,17 @@ Public Class ChangeTrackingTests
     End Sub
 
     <Fact>
-    Public Sub BodyRow_ChangedByANewValue_NotByNothingToEmptyOrFirstDate()
+    Public Sub BodyRow_ChangedByANewValueOrDate_NotByNothingToEmpty()
         Dim r As New Hospitalizacie3BodyRow
         r.Meno = ""
-        r.Datum = New Date(2013, 9, 1)
         r.Cena = 0
         r.TypRiadku = "H"
         r.Id = 5
         Assert.False(r.Changed)
         r.Datum = New Date(2013, 9, 2)
+        Assert.True(r.Changed)
+        r.Saved = True
+        r.Datum = Nothing
         Assert.True(r.Changed)
         r.Saved = True
         Assert.False(r.Changed)

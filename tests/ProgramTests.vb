@@ -15,6 +15,15 @@ Public Class ProgramTests
         Finally
             server.Kill()
         End Try
+        ' 2.4.0 is older than 2.35.0: no update is asked for.
+        server = StartServer("2.4.0", "R", IO.Path.Combine(Folder, "received"))
+        Try
+            Using main As frmMainWindow = StartMain()
+                Assert.True(main.Visible)
+            End Using
+        Finally
+            server.Kill()
+        End Try
     End Sub
 
     <Fact>

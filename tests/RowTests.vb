@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Row editing in the batch editor: the row buttons, the navigation and the hospitalisation type.
 ''' </summary>
 Public Class RowTests
@@ -13,7 +13,7 @@ Public Class RowTests
             editor.txtOdosielatelKod.Text = "A12345107"
             editor.btnSaveRow.PerformClick()
             editor.btnNew.PerformClick()
-            EnterRow(editor, "S", "N", "KRATKA EVA", Date.MinValue, "")
+            EnterRow(editor, "S", "N", "KRATKA EVA", Today, "")
             editor.txtSzmKatCislo.Text = "K123"
             editor.txtCena.Text = "12,5"
             editor.txtSZMMnozstvo.Text = "2"
@@ -48,7 +48,12 @@ Public Class RowTests
             Assert.Equal("P", editor.cmbHospitalizaciaTyp.SelectedValue)
             Assert.Equal("V01", editor.txtSzmKatCislo.Text)
             Assert.Equal(Date.MinValue, editor.dtpDatumNastupu.Value)
+            editor.btnPrevious.PerformClick()
+            editor.dtpDatumNastupu.Value = Date.MinValue
+            editor.btnSaveRow.PerformClick()
+            editor.btnDavkaSave.PerformClick()
         End Using
+        Assert.Equal(DBNull.Value, Query("SELECT datum_nastupu FROM HospitalizacieBody WHERE meno_poistenca = 'KRATKA EVA'").Rows(0)(0))
     End Sub
 
     <Fact>

@@ -147,6 +147,9 @@ Public Class ValidationTests
         Assert.Equal("", v.ValidDatumHospi("", "N", batch, "H"))
         Assert.StartsWith("Dátum a čas", v.ValidDatumHospi("", "A", batch, "H"))
         Assert.StartsWith("Dátum a čas", v.ValidDatumHospi("2013090x", "N", batch, "H"))
+        Assert.StartsWith("Dátum a čas", v.ValidDatumHospi("20131301 0930", "A", batch, "H"))
+        Assert.StartsWith("Dátum a čas", v.ValidDatumHospi("201309", "N", batch, "H"))
+        Assert.StartsWith("Dátum a čas", v.ValidDatumHospi("20131301", "U", batch, "S"))
         Assert.Equal("", v.ValidDatumHospi("", "U", batch, "S"))
         Assert.StartsWith("Dátum hospitalizácie sa nepoužíva", v.ValidDatumHospi("20130901", "N", batch, "J"))
     End Sub
@@ -166,6 +169,8 @@ Public Class ValidationTests
         cas = "2400"
         Assert.False(v.ValidCasNastupu(cas, "H", "A", msg))
         cas = "2360"
+        Assert.False(v.ValidCasNastupu(cas, "H", "A", msg))
+        cas = "ab12"
         Assert.False(v.ValidCasNastupu(cas, "H", "A", msg))
     End Sub
 
@@ -199,6 +204,8 @@ Public Class ValidationTests
         Assert.Equal("", v.ValidKodCL("K1", "H", "N"))
         Assert.Equal("", v.ValidDatumCL("", "N", "H"))
         Assert.Equal("", v.ValidDatumCL("20130901", "N", "H"))
+        Assert.NotEqual("", v.ValidDatumCL("20130231", "N", "H"))
+        Assert.NotEqual("", v.ValidDatumCL("201309", "N", "H"))
         Assert.NotEqual("", v.ValidHospiPoznamka(" ", "H", "C"))
         Assert.Equal("", v.ValidHospiPoznamka("", "H", "D"))
     End Sub
@@ -222,6 +229,8 @@ Public Class ValidationTests
         Assert.Equal("", v.ValidPoznamka("", "O"))
         Assert.NotEqual("", v.ValidSzmDatumPouzitia("2013091", "S"))
         Assert.Equal("", v.ValidSzmDatumPouzitia("20130901", "S"))
+        Assert.Equal("", v.ValidSzmDatumPouzitia(" 20130901", "S"))
+        Assert.NotEqual("", v.ValidSzmDatumPouzitia("20131301", "S"))
         Assert.Equal("", v.ValidSzmDatumPouzitia("", "H"))
     End Sub
 
