@@ -1,4 +1,4 @@
-﻿''' <summary>
+''' <summary>
 ''' Row editing in the batch editor: the row buttons, the navigation and the hospitalisation type.
 ''' </summary>
 Public Class RowTests
