@@ -256,7 +256,7 @@ Public Class Hospitalizacie3Validation
 #Region " ValidTypHospitalizacie "
     Public Function ValidTypHospitalizacie(ByVal sTyp As String, ByVal sTypRiadku As String) As String
         Dim msgError As String
-        Dim strTempTyp As String, strTempRiadok As String, sTyp_U As String
+        Dim strTempTyp As String, strTempRiadok As String
         Dim bReturn As Boolean
 
         ' Both the row type and the hospitalisation type are compared upper-case, so "h" and "a"
@@ -289,8 +289,8 @@ Public Class Hospitalizacie3Validation
                     msgError = "Typ hospitalizácie musí byť N, U, ak je typ riadku S, O, J." & vbNewLine
                 End If
             ElseIf strTempRiadok = "V" Then
-                sTyp_U = UCase(sTyp)
-                Select Case sTyp_U
+                strTempTyp = UCase(sTyp)
+                Select Case strTempTyp
                     Case "N", "P", "A" : bReturn = True
                     Case Else : bReturn = False
                 End Select
@@ -435,9 +435,7 @@ Public Class Hospitalizacie3Validation
         Dim sDatum As String = ""
         Dim sCas As String = ""
         Dim msg As String = ""
-        Dim sTempCas As Date
-        Dim sTypRiadku_U As String
-        Dim sTyp_JA As String
+        Dim datumHospitalizacie As Date
         Dim bReturn As Boolean
 
         ' Len is used rather than .Length so a Nothing input gives 0 and falls through with sDatum
@@ -450,27 +448,25 @@ Public Class Hospitalizacie3Validation
             sCas = ""
         End If
 
-        sTypRiadku_U = sTypRiadku
-        Select Case sTypRiadku_U
+        Select Case sTypRiadku
             Case "H"
                 msg = ""
                 If Len(sDatum) = 8 AndAlso IsNumeric(sDatum) AndAlso IsDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4)) Then
                     ' The date is rebuilt as day.month.year before parsing, so "20130901" becomes
                     ' "01.09.2013". CDate reads it with the current culture, which must therefore
                     ' accept that order.
-                    sTempCas = CDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
-                    If IsDate(sTempCas) Then
-                        sTyp_JA = sTyp
-                        Select Case sTyp_JA
+                    datumHospitalizacie = CDate(sDatum.Substring(6, 2) & "." & sDatum.Substring(4, 2) & "." & sDatum.Substring(0, 4))
+                    If IsDate(datumHospitalizacie) Then
+                        Select Case sTyp
                             Case "A", "P"
                                 ' Only the date is compared, not the time. A stay dated on the
                                 ' batch date itself passes, and one dated a day later fails.
-                                bReturn = sTempCas > sDatumDavky
+                                bReturn = datumHospitalizacie > sDatumDavky
                                 If bReturn Then
                                     msg = "Dátum hospitalizácie nesmie byť väčší ako je aktuálny dátum resp. dátum vytvorenia dávky." & vbNewLine
                                 End If
                             Case "K", "O"
-                                bReturn = sTempCas > sDatumDavky
+                                bReturn = datumHospitalizacie > sDatumDavky
                                 If bReturn Then
                                     msg = "Dátum ukončenia hospitalizácie nesmie byť väčší ako je aktuálny dátum resp. dátum vytvorenia dávky." & vbNewLine
                                 End If
@@ -516,7 +512,6 @@ Public Class Hospitalizacie3Validation
     Public Function ValidUkoncenie(ByVal sKod As String, ByVal sTypHospitalizacie As String) As String
         Dim msg As String = ""
         Dim Expression As System.Text.RegularExpressions.Regex
-        Dim msgKUHD As String
 
         ' K and O require the discharge code. For U it is optional but must be well-formed when
         ' given. For every other type it must be empty.
@@ -527,23 +522,20 @@ Public Class Hospitalizacie3Validation
                 ' upper-cased and the match ignores case.
                 Expression = New System.Text.RegularExpressions.Regex("(E|I|N|O|P|R|S|Z)([0-9]){3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                 If Not Expression.Match(Trim(sKod).ToUpper).Success Then
-                    msgKUHD = "Kód ukončenia hospitalizácie musí byť v tvare XYYY, kde X je dôvod ukončenia a YYY je odbornosť pri ukončení, ak je typ hospitalizácie K, O." & vbNewLine
-                    msg = msgKUHD
+                    msg = "Kód ukončenia hospitalizácie musí byť v tvare XYYY, kde X je dôvod ukončenia a YYY je odbornosť pri ukončení, ak je typ hospitalizácie K, O." & vbNewLine
                 End If
                 Expression = Nothing
             Case "U"
                 If sKod <> "" Then
                     Expression = New System.Text.RegularExpressions.Regex("(E|I|N|O|P|R|S|Z)([0-9]){3}", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
                     If Not Expression.Match(Trim(sKod).ToUpper).Success Then
-                        msgKUHD = "Kód ukončenia hospitalizácie musí byť v tvare XYYY, kde X je dôvod ukončenia a YYY je odbornosť pri ukončení, ak je typ hospitalizácie U a kód ukončenia je vyplnený." & vbNewLine
-                        msg = msgKUHD
+                        msg = "Kód ukončenia hospitalizácie musí byť v tvare XYYY, kde X je dôvod ukončenia a YYY je odbornosť pri ukončení, ak je typ hospitalizácie U a kód ukončenia je vyplnený." & vbNewLine
                     End If
                     Expression = Nothing
                 End If
             Case Else
                 If sKod <> "" Then
-                    msgKUHD = "Kód ukončenia hospitalizácie musí byť prázdny ak je typ hospitalizácie A, N, P, B, C, D." & vbNewLine
-                    msg = msgKUHD
+                    msg = "Kód ukončenia hospitalizácie musí byť prázdny ak je typ hospitalizácie A, N, P, B, C, D." & vbNewLine
                 End If
         End Select
 
@@ -666,17 +658,17 @@ Public Class Hospitalizacie3Validation
     End Function
 #End Region
 
-#Region " ValidKodCLvalid "
+#Region " ValidKodCL "
     Public Function ValidKodCL(ByVal sKodCL As String, ByVal TypRiadku As String, ByVal TypHospi As String) As String
-        Dim ADVERSErr As String
-        ADVERSErr = ""
+        Dim msgError As String
+        msgError = ""
 
         ' For H rows the code must be empty unless the hospitalisation type is N. Other row types
         ' are not restricted.
         If TypRiadku = "H" And Not TypHospi = "N" And sKodCL.Trim.Length > 0 Then
-            ADVERSErr = "Operačný kód ČL musí byť v riadku typu H prázdny, ak to nie je hospitalizácia typu N." & vbNewLine
+            msgError = "Operačný kód ČL musí byť v riadku typu H prázdny, ak to nie je hospitalizácia typu N." & vbNewLine
         End If
-        Return ADVERSErr
+        Return msgError
 
     End Function
 #End Region
@@ -821,86 +813,86 @@ Public Class Hospitalizacie3Validation
 
 #Region " ValidSzmKatCislo "
     Public Function ValidSzmKatCislo(ByVal sSzmKatCislo As String, ByVal TypRiadku As String) As String
-        Dim ADVERSErr As String
-        ADVERSErr = ""
+        Dim msgError As String
+        msgError = ""
 
         ' A code is required for S, O, J and V rows. For other rows it is optional but limited to
         ' 10 characters.
         If (TypRiadku = "S" Or TypRiadku = "O" Or TypRiadku = "J" Or TypRiadku = "V") And sSzmKatCislo.Trim.Length = 0 Then
-            ADVERSErr = "Kód musí byť v riadku typu S, O, J, V vyplnený." & vbNewLine
+            msgError = "Kód musí byť v riadku typu S, O, J, V vyplnený." & vbNewLine
         ElseIf sSzmKatCislo <> "" Then
             ' The limit uses the untrimmed length, so surrounding spaces count toward the 10
             ' characters.
             If sSzmKatCislo.Length > 10 Then
-                ADVERSErr = "Kód nesmie byť dlhší ako 10 znakov." & vbNewLine
+                msgError = "Kód nesmie byť dlhší ako 10 znakov." & vbNewLine
             End If
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 #End Region
 
 #Region " ValidSzmCena "
     Public Function ValidSZMCena(ByVal sCena As String, ByVal TypRiadku As String) As String
-        Dim ADVERSErr As String
-        ADVERSErr = ""
+        Dim msgError As String
+        msgError = ""
 
         ' V rows are not in this list, so their price is optional.
         If (TypRiadku = "S" Or TypRiadku = "O" Or TypRiadku = "J") And sCena.Trim.Length = 0 Then
-            ADVERSErr = "Cena musí byť v riadku typu S, O, J vyplnená." & vbNewLine
+            msgError = "Cena musí byť v riadku typu S, O, J vyplnená." & vbNewLine
         ElseIf sCena <> "" Then
             ' This uses the same dot-to-comma replacement as ValidHospiCena, so both decimal
             ' separators are accepted.
             If Not IsNumeric(sCena.Replace(".", ",")) Then
-                ADVERSErr = "Cena musí byť číslo." & vbNewLine
+                msgError = "Cena musí byť číslo." & vbNewLine
             End If
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 #End Region
 
 #Region " ValidSZMMnozstvo "
     Public Function ValidSZMMnozstvo(ByVal sMnozstvo As String, ByVal TypRiadku As String) As String
-        Dim ADVERSErr As String = ""
+        Dim msgError As String = ""
 
         ' A quantity is required for S, O, J and V rows. For V it must also be non-zero, so "0"
         ' and "0,00" are rejected.
         If (TypRiadku = "S" Or TypRiadku = "O" Or TypRiadku = "J" Or TypRiadku = "V") And sMnozstvo.Trim.Length = 0 Then
-            ADVERSErr = "Množstvo musí byť v riadku typu S, O, J, V vyplnené." & vbNewLine
+            msgError = "Množstvo musí byť v riadku typu S, O, J, V vyplnené." & vbNewLine
         ElseIf sMnozstvo <> "" Then
             If Not IsNumeric(sMnozstvo) Then
-                ADVERSErr = "Množstvo musí byť číslo." & vbNewLine
+                msgError = "Množstvo musí byť číslo." & vbNewLine
             ElseIf TypRiadku = "V" And IsNumeric(sMnozstvo) Then
                 If CDec(sMnozstvo) = 0 Then
-                    ADVERSErr = "Množstvo musí byť rozdielne od 0 pri riadku typu V." & vbNewLine
+                    msgError = "Množstvo musí byť rozdielne od 0 pri riadku typu V." & vbNewLine
                 End If
             End If
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 #End Region
 
 #Region " ValidSZMProdukt "
     Public Function ValidSZMProdukt(ByVal sKod As String, ByVal TypRiadku As String) As String
-        Dim ADVERSErr As String = ""
+        Dim msgError As String = ""
 
         ' Only V rows require this code. For other rows any value is accepted.
         If TypRiadku = "V" And sKod.Trim.Length = 0 Then
-            ADVERSErr = "Kód výkonu musí byť v riadku typu V vyplnený." & vbNewLine
+            msgError = "Kód výkonu musí byť v riadku typu V vyplnený." & vbNewLine
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 #End Region
 
 #Region " ValidPoznamka "
     Public Function ValidPoznamka(ByVal sPoznamka As String, ByVal TypRiadku As String) As String
-        Dim ADVERSErr As String
-        ADVERSErr = ""
+        Dim msgError As String
+        msgError = ""
 
         ' Only S rows require the reason for use.
         If TypRiadku = "S" And sPoznamka.Trim.Length = 0 Then
-            ADVERSErr = "Dôvod použitia musí byť v riadku typu S vyplnený." & vbNewLine
+            msgError = "Dôvod použitia musí byť v riadku typu S vyplnený." & vbNewLine
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 
 #End Region
@@ -965,14 +957,14 @@ Public Class Hospitalizacie3Validation
 #Region " ValidHospiPoznamka "
     Public Function ValidHospiPoznamka(ByVal sPoznamka As String, ByVal TypRiadku As String, _
                                        ByVal TypHospi As String) As String
-        Dim ADVERSErr As String
-        ADVERSErr = ""
+        Dim msgError As String
+        msgError = ""
 
         ' A postponement reason is required only for H rows of type C.
         If TypRiadku = "H" And TypHospi = "C" And sPoznamka.Trim.Length = 0 Then
-            ADVERSErr = "Dôvod odkladu hospitalizácie musí byť v riadku typu H a pri hospitalizácii typu C vyplnený." & vbNewLine
+            msgError = "Dôvod odkladu hospitalizácie musí byť v riadku typu H a pri hospitalizácii typu C vyplnený." & vbNewLine
         End If
-        Return ADVERSErr
+        Return msgError
     End Function
 #End Region
 
