@@ -24,41 +24,41 @@ Partial Class frmMainWindow
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMainWindow))
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
         Me.mnuBatches = New System.Windows.Forms.MenuItem()
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem()
+        Me.mnuDovera = New System.Windows.Forms.MenuItem()
         Me.mnuSettings = New System.Windows.Forms.MenuItem()
-        Me.MenuItem2 = New System.Windows.Forms.MenuItem()
+        Me.mnuDocuments = New System.Windows.Forms.MenuItem()
         Me.mnuRozhranie = New System.Windows.Forms.MenuItem()
         Me.mnuSupisZmien = New System.Windows.Forms.MenuItem()
         Me.mnuExit = New System.Windows.Forms.MenuItem()
-        Me.MenuItem3 = New System.Windows.Forms.MenuItem()
+        Me.mnuVszp = New System.Windows.Forms.MenuItem()
         Me.SuspendLayout()
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuBatches, Me.mnuSettings, Me.MenuItem2, Me.mnuExit})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuBatches, Me.mnuSettings, Me.mnuDocuments, Me.mnuExit})
         resources.ApplyResources(Me.MainMenu1, "MainMenu1")
         '
         'mnuBatches
         '
         resources.ApplyResources(Me.mnuBatches, "mnuBatches")
         Me.mnuBatches.Index = 0
-        Me.mnuBatches.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuItem1, Me.MenuItem3})
+        Me.mnuBatches.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuDovera, Me.mnuVszp})
         '
-        'MenuItem1
+        'mnuDovera
         '
-        resources.ApplyResources(Me.MenuItem1, "MenuItem1")
-        Me.MenuItem1.Index = 0
+        resources.ApplyResources(Me.mnuDovera, "mnuDovera")
+        Me.mnuDovera.Index = 0
         '
         'mnuSettings
         '
         resources.ApplyResources(Me.mnuSettings, "mnuSettings")
         Me.mnuSettings.Index = 1
         '
-        'MenuItem2
+        'mnuDocuments
         '
-        resources.ApplyResources(Me.MenuItem2, "MenuItem2")
-        Me.MenuItem2.Index = 2
-        Me.MenuItem2.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRozhranie, Me.mnuSupisZmien})
+        resources.ApplyResources(Me.mnuDocuments, "mnuDocuments")
+        Me.mnuDocuments.Index = 2
+        Me.mnuDocuments.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuRozhranie, Me.mnuSupisZmien})
         '
         'mnuRozhranie
         '
@@ -75,10 +75,10 @@ Partial Class frmMainWindow
         resources.ApplyResources(Me.mnuExit, "mnuExit")
         Me.mnuExit.Index = 3
         '
-        'MenuItem3
+        'mnuVszp
         '
-        resources.ApplyResources(Me.MenuItem3, "MenuItem3")
-        Me.MenuItem3.Index = 1
+        resources.ApplyResources(Me.mnuVszp, "mnuVszp")
+        Me.mnuVszp.Index = 1
         '
         'frmMainWindow
         '
@@ -94,8 +94,8 @@ Partial Class frmMainWindow
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuBatches As System.Windows.Forms.MenuItem
     Friend WithEvents mnuRozhranie As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDocuments As System.Windows.Forms.MenuItem
     Friend WithEvents mnuSupisZmien As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuVszp As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuDovera As System.Windows.Forms.MenuItem
 End Class

@@ -52,7 +52,7 @@ Public Class frmMainWindow
         Me.Close()
     End Sub
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub mnuDovera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDovera.Click
         ' Every click opens a new window, and the field keeps only the most recent one.
         myHospitalizacie3 = New frmHospitalizacie3
         myHospitalizacie3.MdiParent = Me
@@ -73,30 +73,30 @@ Public Class frmMainWindow
     End Sub
 
     Protected Function CheckLatestVersion() As DialogResult
-        Dim temp As New wsCalranor.CalranorSoapService()
-        Dim tempCookies As New System.Net.CookieContainer()
-        Dim IPServer As String
-        Dim PortServer As String
-        Dim LatestVersion As String
+        Dim service As New wsCalranor.CalranorSoapService()
+        Dim cookies As New System.Net.CookieContainer()
+        Dim IPProxy As String
+        Dim PortProxy As String
+        Dim InstalledVersion As String
         Dim Result As System.Windows.Forms.DialogResult = Windows.Forms.DialogResult.OK
 
         Dim input As wsCalranor.ZistiVerziuVstup
         Dim output As wsCalranor.ZistiVerziuVystup
 
-        IPServer = mySettings.txtIP.Text
-        PortServer = mySettings.txtPort.Text
+        IPProxy = mySettings.txtIP.Text
+        PortProxy = mySettings.txtPort.Text
 
-        If IPServer <> "" And PortServer <> "" Then
-            Dim ProxyURL As String = "http://" + IPServer + ":" + PortServer + "/"
+        If IPProxy <> "" And PortProxy <> "" Then
+            Dim ProxyURL As String = "http://" + IPProxy + ":" + PortProxy + "/"
             Dim ProxyObject As New System.Net.WebProxy(ProxyURL)
 
             ' The settings hold no proxy account: the proxy gets the signed-in user's credentials.
             ProxyObject.Credentials = System.Net.CredentialCache.DefaultCredentials
-            temp.Proxy = ProxyObject
+            service.Proxy = ProxyObject
         End If
 
-        temp.CookieContainer = tempCookies
-        temp.PreAuthenticate = True
+        service.CookieContainer = cookies
+        service.PreAuthenticate = True
 
 
         output = New wsCalranor.ZistiVerziuVystup
@@ -110,35 +110,35 @@ Public Class frmMainWindow
         Dim provider As New Microsoft.Web.Services3.Design.UsernameTokenProvider("apiaccount", "PASSWORD_PLACEHOLDER")
         Dim token As Microsoft.Web.Services3.Security.Tokens.UsernameToken = provider.GetToken()
 
-        temp.SetClientCredential(Of Microsoft.Web.Services3.Security.Tokens.UsernameToken)(token)
-        Dim TempPolicy As Microsoft.Web.Services3.Design.Policy
+        service.SetClientCredential(Of Microsoft.Web.Services3.Security.Tokens.UsernameToken)(token)
+        Dim policy As Microsoft.Web.Services3.Design.Policy
         Dim assert(0) As Microsoft.Web.Services3.Design.PolicyAssertion
         ' The WSE policy sends the username token as required by UsernameOverTransport, so
         ' credentials are expected to travel over a secured transport.
         assert(0) = New Microsoft.Web.Services3.Design.UsernameOverTransportAssertion
-        TempPolicy = New Microsoft.Web.Services3.Design.Policy(assert)
+        policy = New Microsoft.Web.Services3.Design.Policy(assert)
 
-        temp.SetPolicy(TempPolicy)
+        service.SetPolicy(policy)
 
         Try
-            output = temp.ZistiVerziu(input)
+            output = service.ZistiVerziu(input)
 
             If Not output Is Nothing Then
-                LatestVersion = My.Application.Info.Version.Major.ToString + "." + _
+                InstalledVersion = My.Application.Info.Version.Major.ToString + "." + _
                                 My.Application.Info.Version.Minor.ToString + "." + _
                                 My.Application.Info.Version.Build.ToString
 
-                If New Version(output.AktualnaVerzia) > New Version(LatestVersion) Then
+                If New Version(output.AktualnaVerzia) > New Version(InstalledVersion) Then
 
                     Select Case output.TypAktualizacie
                         Case "R"
-                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako nutná. Prosím stiahnite a nainštalujte si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv. Program bude teraz ukončený.", LatestVersion, output.AktualnaVerzia))
+                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako nutná. Prosím stiahnite a nainštalujte si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv. Program bude teraz ukončený.", InstalledVersion, output.AktualnaVerzia))
                             Result = Windows.Forms.DialogResult.Abort
                         Case "I"
-                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako dôležitá. Môžete používať aj naďalej vašu verziu bez obmedzení, odporúčame Vám však stiahnuť a nainštalovať si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv.", LatestVersion, output.AktualnaVerzia))
+                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako dôležitá. Môžete používať aj naďalej vašu verziu bez obmedzení, odporúčame Vám však stiahnuť a nainštalovať si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv.", InstalledVersion, output.AktualnaVerzia))
                             Result = Windows.Forms.DialogResult.OK
                         Case "O"
-                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako nedôležitá. Môžete používať aj naďalej vašu verziu bez obmedzení, odporúčame Vám však stiahnuť a nainštalovať si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv.", LatestVersion, output.AktualnaVerzia))
+                            MessageBox.Show(String.Format("Vaša verzia programu ({0}) je rozdielna od aktuálnej ({1}). Aktualizácia bola označená ako nedôležitá. Môžete používať aj naďalej vašu verziu bez obmedzení, odporúčame Vám však stiahnuť a nainštalovať si novú verziu programu z Elektronickej pobočky Dôvery, kde nájdete aj podrobný zoznam opráv.", InstalledVersion, output.AktualnaVerzia))
                             Result = Windows.Forms.DialogResult.OK
                     End Select
                 Else
@@ -183,7 +183,7 @@ Public Class frmMainWindow
         myRozhranie.Show()
     End Sub
 
-    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+    Private Sub mnuVszp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuVszp.Click
         myHospitalizacie3 = New frmHospitalizacie3
         myHospitalizacie3.MdiParent = Me
         myHospitalizacie3.StartPosition = FormStartPosition.Manual

@@ -32,7 +32,7 @@ Friend Module TestProgram
 
     ''' <summary>The editor of Dôvera ZP (24) or VŠZP (25), opened from the menu.</summary>
     Friend Function OpenEditor(ByVal main As frmMainWindow, Optional ByVal vszp As Boolean = False) As frmHospitalizacie3
-        If vszp Then main.MenuItem3.PerformClick() Else main.MenuItem1.PerformClick()
+        If vszp Then main.mnuVszp.PerformClick() Else main.mnuDovera.PerformClick()
         Return main.myHospitalizacie3
     End Function
 
