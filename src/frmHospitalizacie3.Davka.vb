@@ -404,7 +404,7 @@ Partial Public Class frmHospitalizacie3
         End If
     End Sub
 
-    Private Sub RowType_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTypRiadku.SelectedValueChanged
+    Private Sub RowType_SelectedValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbTypRiadku.SelectedValueChanged
         RowTypeSet()
     End Sub
 
@@ -473,11 +473,7 @@ Partial Public Class frmHospitalizacie3
     End Function
 
     Private Function DavkaCheck() As Boolean
-        Dim result As Boolean = True
-
-        result = ValidWholeHeader()
-
-        DavkaCheck = result
+        DavkaCheck = ValidWholeHeader()
     End Function
 
     'ovladacie tlacidla
@@ -538,8 +534,8 @@ Partial Public Class frmHospitalizacie3
         newLoadBatch.load_path = Me.mySettings.txtLoadDirectory.Text
         newLoadBatch.mySettings = mySettings
         newLoadBatch.AllowedIC = Me.AllowedIC
-        Dim result2 As DialogResult = newLoadBatch.ShowDialog
-        If result2 = DialogResult.OK Then
+        Dim loadResult As DialogResult = newLoadBatch.ShowDialog
+        If loadResult = DialogResult.OK Then
             OddeleniaInit()
             ' The selected ID is read before the dialog is closed and disposed.
             DavkaOpen(newLoadBatch.iSelectedID)
@@ -550,7 +546,7 @@ Partial Public Class frmHospitalizacie3
             If Me.cn.State = ConnectionState.Closed Then
                 Me.cn.Open()
             End If
-        ElseIf result2 = DialogResult.Abort Then 'kontrola integrity vybranej davky
+        ElseIf loadResult = DialogResult.Abort Then 'kontrola integrity vybranej davky
             newLoadBatch.Close()
             newLoadBatch.Dispose()
             If Me.cn.State = ConnectionState.Closed Then

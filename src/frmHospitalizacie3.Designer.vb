@@ -69,7 +69,7 @@ Partial Class frmHospitalizacie3
         Me.lblUkoncenieTyp = New System.Windows.Forms.Label()
         Me.pnlHospiN = New System.Windows.Forms.Panel()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.txKodCL = New System.Windows.Forms.TextBox()
+        Me.txtKodCL = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtCenaHospi = New System.Windows.Forms.TextBox()
         Me.lblCenaHospi = New System.Windows.Forms.Label()
@@ -709,7 +709,7 @@ Partial Class frmHospitalizacie3
         '
         Me.pnlHospiN.Controls.Add(Me.dtpDatumCL)
         Me.pnlHospiN.Controls.Add(Me.Label4)
-        Me.pnlHospiN.Controls.Add(Me.txKodCL)
+        Me.pnlHospiN.Controls.Add(Me.txtKodCL)
         Me.pnlHospiN.Controls.Add(Me.Label3)
         Me.pnlHospiN.Controls.Add(Me.txtCenaHospi)
         Me.pnlHospiN.Controls.Add(Me.lblCenaHospi)
@@ -731,14 +731,14 @@ Partial Class frmHospitalizacie3
         Me.Label4.TabIndex = 64
         Me.Label4.Text = "Dátum zaradenia do ČL v inej ZP"
         '
-        'txKodCL
+        'txtKodCL
         '
-        Me.txKodCL.Anchor = System.Windows.Forms.AnchorStyles.Top
-        Me.txKodCL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.txKodCL.Location = New System.Drawing.Point(180, 35)
-        Me.txKodCL.Name = "txKodCL"
-        Me.txKodCL.Size = New System.Drawing.Size(117, 20)
-        Me.txKodCL.TabIndex = 62
+        Me.txtKodCL.Anchor = System.Windows.Forms.AnchorStyles.Top
+        Me.txtKodCL.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.txtKodCL.Location = New System.Drawing.Point(180, 35)
+        Me.txtKodCL.Name = "txtKodCL"
+        Me.txtKodCL.Size = New System.Drawing.Size(117, 20)
+        Me.txtKodCL.TabIndex = 62
         '
         'Label3
         '

@@ -100,7 +100,7 @@ Partial Public Class frmHospitalizacie3
         Dim rows As New Hospitalizacie3BodyRows
         For Each row As DataRow In DbTable(cn, "SELECT * FROM HospitalizacieBody WHERE id_davky = ? ORDER BY id_riadku", idDavky).Rows
             Dim r As New Hospitalizacie3BodyRow
-            ' Rows stored before step 2.10 have no row type: they are hospital stays.
+            ' Rows stored before version 2.10 have no row type: they are hospital stays.
             Dim typRiadku As String = If("" & row("typ_riadku") = "", "H", "" & row("typ_riadku"))
             Dim kod As String = "" & row(If(typRiadku = "H", "kod_cl", "szm_kat_cislo"))
             r.Open(row("id_riadku"), "" & row("oddelenie"), "" & row("meno_poistenca"), "" & row("eu_id") = "", _
@@ -389,7 +389,7 @@ Partial Public Class frmHospitalizacie3
             If(chkEU.Checked, txtEUsex.Text, ""), cmbHospitalizaciaTyp.SelectedValue, _
             DateTimeField(dtpDatumNastupu.Value, txtCasNastupu.Text), _
             txtDiagnoza.Text, cmbOdosielatelTyp.SelectedValue, txtOdosielatelKod.Text, cmbUkoncenieTyp.SelectedValue & txtUkoncenieOdbornost.Text, _
-            If(cmbTypRiadku.SelectedValue = "H", txtCenaHospi.Text, txtCena.Text), txKodCL.Text, DateField(dtpDatumCL.Value), _
+            If(cmbTypRiadku.SelectedValue = "H", txtCenaHospi.Text, txtCena.Text), txtKodCL.Text, DateField(dtpDatumCL.Value), _
             txtPoznamka.Text, txtSzmKatCislo.Text, txtSZMMnozstvo.Text, DateField(szmDatumPouzitia.Value), txtSZMDovod.Text, cmbDK.SelectedValue}
         For i As Integer = 0 To f.Length - 1
             f(i) = ("" & f(i)).Trim
@@ -403,7 +403,7 @@ Partial Public Class frmHospitalizacie3
     Private Function DetailControls(ByVal typRiadku As String) As Control()
         Return New Control() {cmbTypRiadku, cmbOddelenia, txtCisloPoistenca, txtMenoPoistenca, txtEUstat, txtEUID, txtEUsex, _
             cmbHospitalizaciaTyp, dtpDatumNastupu, txtDiagnoza, cmbOdosielatelTyp, txtOdosielatelKod, txtUkoncenieOdbornost, _
-            If(typRiadku = "H", txtCenaHospi, txtCena), txKodCL, dtpDatumCL, txtPoznamka, txtSzmKatCislo, txtSZMMnozstvo, _
+            If(typRiadku = "H", txtCenaHospi, txtCena), txtKodCL, dtpDatumCL, txtPoznamka, txtSzmKatCislo, txtSZMMnozstvo, _
             szmDatumPouzitia, txtSZMDovod, cmbDK, txtCasNastupu, cmbUkoncenieTyp}
     End Function
 
@@ -440,7 +440,7 @@ Partial Public Class frmHospitalizacie3
         txtUkoncenieOdbornost.Text = Mid(f(12), 2)
         txtCenaHospi.Text = f(13)
         txtCena.Text = f(13)
-        txKodCL.Text = f(14)
+        txtKodCL.Text = f(14)
         ShowDate(dtpDatumCL, f(15))
         txtPoznamka.Text = f(16)
         txtSzmKatCislo.Text = f(17)
@@ -492,7 +492,7 @@ Partial Public Class frmHospitalizacie3
         End If
         If Not pnlHospiN.Visible Then
             txtCenaHospi.Text = ""
-            txKodCL.Text = ""
+            txtKodCL.Text = ""
             dtpDatumCL.Value = Date.MinValue
         End If
         RowTypeSet()

@@ -52,7 +52,7 @@ Partial Public Class frmHospitalizacie3
     Friend WithEvents LblRowType As System.Windows.Forms.Label
     Friend WithEvents dtpDatumCL As UIComponent.DateTimePicker
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents txKodCL As System.Windows.Forms.TextBox
+    Friend WithEvents txtKodCL As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents dtpDatumNastupu As UIComponent.DateTimePicker
 
