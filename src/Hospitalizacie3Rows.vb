@@ -1,6 +1,5 @@
 Option Strict On
 Imports System
-Imports System.Data.SqlClient
 
 ''' <summary>
 ''' One line of a hospital stay report. Each setter records a real change of value in Changed,
