@@ -158,7 +158,7 @@ Partial Public Class frmHospitalizacie3
             ' The batch stays disabled until one is created or opened.
             DavkaEnable(False)
         Catch ex As Exception
-            MessageBox.Show("Problém pri spustení programu calraNor: " & ex.ToString & ";" & ex.Message.ToString & ";" & ex.TargetSite.Name, "Chyba", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            MessageBox.Show("Problém pri spustení programu calraNor: " & ex.ToString & ";" & ex.Message & ";" & ex.TargetSite.Name, "Chyba", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 

@@ -25,7 +25,7 @@ Public Class DateTimePicker
         End Get
         Set(ByVal value As DateTime)
             'Falls der gesetzte Wert eine Null ist
-            If value = DateTime.MinValue = True Then
+            If value = DateTime.MinValue Then
                 'wenn das Format noch das normale ist, merken wir uns die Werte...
                 If bIsNull = False Then
                     ' Only saved on the first blanking, so a second MinValue does not overwrite
@@ -52,7 +52,7 @@ Public Class DateTimePicker
     End Property
 
     Protected Overrides Sub OnCloseUp(ByVal eventargs As EventArgs)
-        If Control.MouseButtons = System.Windows.Forms.MouseButtons.None = True Then
+        If Control.MouseButtons = System.Windows.Forms.MouseButtons.None Then
             If bIsNull = True Then
                 ' Der Scheiss Dialog interpretiert einen Klick in die Jahreszahl
                 ' (also Hoch- und Runterschieben auf MouseUp!
