@@ -348,7 +348,7 @@ Partial Public Class frmHospitalizacie3
         btnNext.Enabled = isEnabled AndAlso index < BodyRows.Count - 1
         btnLast.Enabled = isEnabled AndAlso index < BodyRows.Count - 1
         txtCurrentRow.Text = (index + 1).ToString
-        lblRowsCount.Text = String.Format("{0}", BodyRows.Count)
+        lblRowsCount.Text = BodyRows.Count.ToString
     End Sub
 
     Private Sub BodyNew()
